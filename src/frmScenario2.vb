@@ -35,6 +35,12 @@ Public Class frmScenario2
             "Don't Copy Locale on Compact=False;Jet OLEDB:Compact " & _
             "Without Replica Repair=False;Jet OLEDB:SFP=False"
 
+        ' Fill the data sets
+        odbdaCustomersBind2.Fill(DsCustomersTransactionsBind21)
+        ' Both tables must be filled before the child rows are read below. Otherwise GetChildRows
+        ' finds nothing and the totals show zero.
+        odbdaTransactionsBind2.Fill(DsCustomersTransactionsBind21)
+
     End Sub
 
     ' ***********************************************************************************************
@@ -51,19 +57,13 @@ Public Class frmScenario2
         ' applied to each of the grids.
         Dim tsCustomers As DataGridTableStyle = New DataGridTableStyle
         Dim tsTransactions As DataGridTableStyle = New DataGridTableStyle
-        ' The grid row index is used directly as the tblCustomers row index. This needs at least
-        ' one customer, since an index of -1 throws, and holds only while the grid order matches
-        ' the table order. An empty child array has an upper bound of -1, so the count shows 0.
+        ' The customer is the current row of the grid's binding, which stays right after a sort.
+        ' This needs at least one customer, since with none there is no current row. An empty
+        ' child array has an upper bound of -1, so the count shows 0.
         Dim strTransactions As Single
         Dim strDebits As Single
         Dim i As Integer
         Dim drTransactions() As DataRow
-
-        ' Fill the data sets
-        odbdaCustomersBind2.Fill(DsCustomersTransactionsBind21)
-        ' Both tables must be filled before the child rows are read below. Otherwise GetChildRows
-        ' finds nothing and the totals show zero.
-        odbdaTransactionsBind2.Fill(DsCustomersTransactionsBind21)
 
         ' Set the properties of the table style object
         ' for the Customers table. The code also adds a new
@@ -159,7 +159,7 @@ Public Class frmScenario2
         ' Using the current row of the customers data grid,
         ' get transaction summary information from the child
         ' table T-SQL statement.
-        drTransactions = DsCustomersTransactionsBind21.tblCustomers(dgCustomers.CurrentRowIndex).GetChildRows _
+        drTransactions = CType(BindingContext(DsCustomersTransactionsBind21, "tblCustomers").Current, DataRowView).Row.GetChildRows _
             ("drtblCustomerstblTransactions")
 
         ' Refresh the current transactions count and totals based on the
@@ -241,7 +241,7 @@ Public Class frmScenario2
         ' Using the current row of the customers data grid,
         ' get transaction summary information from the child
         ' table T-SQL statement.
-        drTransactions = DsCustomersTransactionsBind21.tblCustomers(dgCustomers.CurrentRowIndex).GetChildRows _
+        drTransactions = CType(BindingContext(DsCustomersTransactionsBind21, "tblCustomers").Current, DataRowView).Row.GetChildRows _
             ("drtblCustomerstblTransactions")
 
         ' Refresh the current transactions count and totals based on the
