@@ -28,6 +28,7 @@ Public Class frmMain
         Dim objForm As New frmScenario1
 
         objForm.ShowDialog()
+        objForm.Dispose()
 
     End Sub
 
@@ -35,6 +36,7 @@ Public Class frmMain
         Dim objForm As New frmScenario2
 
         objForm.ShowDialog()
+        objForm.Dispose()
 
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
