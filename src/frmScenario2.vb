@@ -60,8 +60,8 @@ Public Class frmScenario2
         ' The customer is the current row of the grid's binding, which stays right after a sort.
         ' This needs at least one customer, since with none there is no current row. An empty
         ' child array has an upper bound of -1, so the count shows 0.
-        Dim strTransactions As Single
-        Dim strDebits As Single
+        Dim sngTotalCredit As Single
+        Dim sngTotalDebit As Single
         Dim i As Integer
         Dim drTransactions() As DataRow
 
@@ -180,21 +180,21 @@ Public Class frmScenario2
 
                 ' The amount column is Single, so the sums are Single too, with float rounding. A
                 ' null amount makes Convert.ToSingle throw.
-                strDebits += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
+                sngTotalDebit += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
 
             Else
 
-                strTransactions += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
+                sngTotalCredit += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
 
             End If
 
         Next
 
         ' Display the total amount of debits for the current record.
-        lblTotalDebit.Text = strDebits.ToString
+        lblTotalDebit.Text = sngTotalDebit.ToString
 
         ' Display the total amount of credits for the current record.
-        lblTotalCredit.Text = strTransactions.ToString
+        lblTotalCredit.Text = sngTotalCredit.ToString
 
     End Sub
 
@@ -231,8 +231,8 @@ Public Class frmScenario2
         Dim drTransactions() As DataRow
         ' The totals are locals, so they restart at zero on each call instead of adding to the
         ' previous customer's sums.
-        Dim strDebits As Single
-        Dim strTransactions As Single
+        Dim sngTotalDebit As Single
+        Dim sngTotalCredit As Single
         Dim i As Integer
 
         '*******************************************************************************
@@ -262,21 +262,21 @@ Public Class frmScenario2
 
                 ' A null amount makes Convert.ToSingle throw, so every transaction row needs an
                 ' amount.
-                strDebits += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
+                sngTotalDebit += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
 
             Else
 
-                strTransactions += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
+                sngTotalCredit += Convert.ToSingle(drTransactions(i).Item("fldTransactionAmount"))
 
             End If
 
         Next
 
         ' Display the total amount of debits for the current record.
-        lblTotalDebit.Text = strDebits.ToString
+        lblTotalDebit.Text = sngTotalDebit.ToString
 
         ' Display the total amount of credits for the current record.
-        lblTotalCredit.Text = strTransactions.ToString
+        lblTotalCredit.Text = sngTotalCredit.ToString
 
     End Sub
 
